@@ -68,14 +68,14 @@ Public Class Form1
             Dim tileGreen As Integer
             Dim tileRed As Integer
             Dim tileBlue As Integer
-            Dim appFile As String = My.Computer.FileSystem.ReadAllText("Apps\" + f.ToString)
+            Dim appFile As String = My.Computer.FileSystem.ReadAllText("Apps\" + f.Name)
             Dim reader As XmlReader = XmlReader.Create(New StringReader(appFile))
             newTile = New DevExpress.XtraEditors.TileItem
             newTileElement = New DevExpress.XtraEditors.TileItemElement
             Dim name As String
             ' The icon folder comes from the file name, not the Name element. For example,
             ' "Notes.ibbe" gives Apps\Notes\icon.png.
-            name = f.ToString.Replace(".ibbe", "")
+            name = f.Name.Replace(".ibbe", "")
             While reader.Read()
 
                 Select Case reader.NodeType
@@ -192,7 +192,7 @@ Public Class Form1
             End While
             ' Any failure loading the icon falls back to the built-in app image.
             Try
-                newTileElement.Image = Drawing.Image.FromFile(Path.GetFullPath("Apps\" + name + "\icon.png"))
+                newTileElement.Image = Drawing.Image.FromFile(Path.GetFullPath(Path.Combine("Apps", name, "icon.png")))
 
             Catch ex As Exception
                 newTileElement.Image = My.Resources.app
@@ -296,6 +296,10 @@ Public Class Form1
     Private Sub tile_sports_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles tile_sports.ItemClick
         Me.where = "goal.com"
         WebInterface.Show()
+    End Sub
+
+    Private Sub tile_store_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles tile_store.ItemClick
+        files.Show()
     End Sub
 
     Private Sub tile_photos_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles tile_photos.ItemClick

@@ -84,6 +84,8 @@ Public Class WebInterface
                     Me.WebBrowser1.Navigate("skydrive.com")
                     Me.btn_close.Image = My.Resources.close_light
                     Me.Panel1.BackColor = Color.FromArgb(255, 255, 255)
+                Case "goal.com"
+                    Me.WebBrowser1.Navigate("goal.com")
             End Select
 
         End If

@@ -11,11 +11,11 @@ Public Class files
         Dim dirInfo As New IO.DirectoryInfo(Path.GetFullPath("Apps"))
         Dim NameFile As FileInfo() = dirInfo.GetFiles("*.ibbe")
         For Each file As FileInfo In NameFile
-            Dim contents As String = My.Computer.FileSystem.ReadAllText("Apps\" & file.ToString)
+            Dim contents As String = My.Computer.FileSystem.ReadAllText("Apps\" & file.Name)
             Dim schemereader As XmlReader = XmlReader.Create(New StringReader(contents))
             newLabel = New Label
             newPanel = New Panel
-            Dim name = file.ToString.Replace(".ibbe", "")
+            Dim name = file.Name.Replace(".ibbe", "")
             ' Tiles stack 128 pixels apart and are 120 high, leaving an 8-pixel gap. The position
             ' only advances on a Name element, so a file without one shares its spot with the next
             ' tile.

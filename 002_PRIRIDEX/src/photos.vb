@@ -13,7 +13,7 @@ Public Class photos
             newPicB = New PictureBox
             newPicB.BackColor = Me.BackColor
             newPicB.Width = Me.Width / 3
-            newPicB.ImageLocation = dir.ToString & "\" & info.ToString
+            newPicB.ImageLocation = info.FullName
             ' At three quarters of the panel height, two tiles cannot share a top-down column, so
             ' each picture gets its own column and the panel scrolls sideways.
             newPicB.Height = FlowL.Height * 3 / 4
@@ -26,7 +26,7 @@ Public Class photos
         For Each info As IO.FileInfo In imgInfo2
             newPicB = New PictureBox
             newPicB.Location = New Point(0, newPos)
-            newPicB.ImageLocation = dir.ToString & "\" & info.ToString
+            newPicB.ImageLocation = info.FullName
             newPicB.BackColor = Me.BackColor
             newPicB.Width = Me.Width / 3
             newPicB.Height = FlowL.Height * 3 / 4
