@@ -142,8 +142,9 @@ Public Class TileControl
         Dim background As Image = item.BackgroundImage
         Dim elements As List(Of TileItemElement) = item.Elements
         If item.Frames.Count > 0 Then
-            background = item.Frames(item.frameIndex Mod item.Frames.Count).BackgroundImage
-            elements = item.Frames(item.frameIndex Mod item.Frames.Count).Elements
+            Dim frame As TileItemFrame = item.Frames(item.frameIndex Mod item.Frames.Count)
+            background = frame.BackgroundImage
+            elements = frame.Elements
         End If
         If background IsNot Nothing Then g.DrawImage(background, r)
         For Each element In elements
