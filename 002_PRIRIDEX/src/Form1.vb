@@ -9,11 +9,18 @@ Public Class Form1
     
     
     ''' <summary>
-    ''' Layout restore happens before createTile adds the app tiles, so the restored layout only
-    ''' ever sees the designer tiles. Restore failures are swallowed and the designer layout stays.
+    ''' createTile adds the app tiles before the layout is restored, so the restored layout places
+    ''' them too. Restore failures are swallowed and the designer layout stays.
     ''' </summary>
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         loadScreen.Show()
+        ' A missing Apps folder fails at GetFiles and adds no app tile.
+        Try
+            Call createTile()
+        Catch ex As Exception
+
+        End Try
+
         If My.Settings.times > 0 Then
             Try
                 Me.TileControl1.RestoreLayoutFromXml("tileLayout.zenvetia")
@@ -21,15 +28,6 @@ Public Class Form1
             End Try
             
         End If
-
-        ' Any exception from createTile ends it here. Tiles already added to newGroup stay, the
-        ' failing file's tile is never added, and later files are skipped. A missing Apps folder
-        ' fails at GetFiles and adds none.
-        Try
-            Call createTile()
-        Catch ex As Exception
-
-        End Try
         
         ' On the first run this creates an empty layout file. Its existence is what later lets
         ' PictureBox1_Click save the layout.
@@ -65,6 +63,9 @@ Public Class Form1
         Dim dir As New DirectoryInfo(Path.GetFullPath("Apps"))
         Dim files As FileInfo() = dir.GetFiles("*.ibbe")
         For Each f In files
+            ' A file that fails to read, such as one with a bad colour value, adds no tile; the
+            ' files after it still do.
+            Try
             Dim tileGreen As Integer
             Dim tileRed As Integer
             Dim tileBlue As Integer
@@ -85,9 +86,9 @@ Public Class Form1
                             Case "Name"
                                 Dim ibbeName As String
                                 Dim printString As String
-                                ' ReadInnerXml moves the reader past the element, so the enclosing
-                                ' Read loop continues after it.
-                                ibbeName = reader.ReadInnerXml.ToString
+                                ' ReadString leaves the reader on the element's end tag, so the
+                                ' enclosing Read loop goes on to the next element.
+                                ibbeName = reader.ReadString.ToString
                                 ' Spaces become underscores. TileControl1_SelectedItemChanged uses
                                 ' this tile Name as the folder for index.html, so "My App" looks
                                 ' in Apps\My_App.
@@ -104,7 +105,7 @@ Public Class Form1
                                 ' The element text is converted to Integer on assignment.
                                 ' Non-numeric text throws, and Color.FromArgb throws outside 0 to
                                 ' 255.
-                                tileRed = reader.ReadInnerXml
+                                tileRed = reader.ReadString
                                 ' Each colour element repaints all states from the channels read
                                 ' so far, with unread channels at 0. With TileR 200, TileG 100,
                                 ' TileB 50 in that order, the tile goes (200,0,0), then
@@ -135,7 +136,7 @@ Public Class Form1
                                 
 
                             Case "TileG"
-                                tileGreen = reader.ReadInnerXml
+                                tileGreen = reader.ReadString
                                 newTile.AppearanceItem.Normal.BackColor = Color.FromArgb(tileRed, tileGreen, 0)
                                 newTile.AppearanceItem.Normal.BorderColor = Color.FromArgb(tileRed, tileGreen, 0)
                                 newTile.AppearanceItem.Normal.BackColor2 = Color.FromArgb(tileRed, tileGreen, 0)
@@ -156,7 +157,7 @@ Public Class Form1
                                 newTile.AppearanceItem.Hovered.Options.UseBorderColor = True
 
                             Case "TileB"
-                                tileBlue = reader.ReadInnerXml
+                                tileBlue = reader.ReadString
                                 newTile.AppearanceItem.Normal.BorderColor = Color.FromArgb(tileRed, tileGreen, tileBlue)
                                 newTile.AppearanceItem.Normal.BackColor2 = Color.FromArgb(tileRed, tileGreen, tileBlue)
                                 newTile.AppearanceItem.Normal.BackColor = Color.FromArgb(tileRed, tileGreen, tileBlue)
@@ -179,7 +180,7 @@ Public Class Form1
 
                             Case "TileSize"
                                 Dim tileSize As String
-                                tileSize = reader.ReadInnerXml.ToString
+                                tileSize = reader.ReadString.ToString
                                 ' Only the exact text "Large" makes a large tile; any other value
                                 ' gives a small one.
                                 If tileSize = "Large" Then
@@ -201,6 +202,8 @@ Public Class Form1
             newTileElement.ImageScaleMode = DevExpress.XtraEditors.TileItemImageScaleMode.Squeeze
             newTile.Elements.Add(newTileElement)
             newGroup.Items.Add(newTile)
+            Catch ex As Exception
+            End Try
         Next
     End Sub
 

@@ -31,15 +31,18 @@ Public Class charmbar
             'This is the maximum mouse X. For the hot corners
             If MousePosition.Y < 10 Then
                 Timer1.Start()
+                hidetimer.Stop()
 
             End If
             If MousePosition.Y > My.Computer.Screen.Bounds.Height - 10 Then 'Controls the Bottom-Right hot Corner
                 Timer1.Start()
+                hidetimer.Stop()
             End If
         End If
         ' 96 is the 86-pixel bar plus a 10-pixel margin, so fading out starts only once the
-        ' pointer is clear of the bar.
+        ' pointer is clear of the bar. Each fade stops the other, so the last one started wins.
         If MousePosition.X < My.Computer.Screen.Bounds.Width - 96 Then
+            Timer1.Stop()
             hidetimer.Start()
         End If
 
@@ -95,6 +98,7 @@ Public Class charmbar
         Form1.Show()
         ' Restarts the fade-in so the bar stays visible while Form1 opens.
         Timer1.Start()
+        hidetimer.Stop()
         Form1.WindowState = FormWindowState.Maximized
         Form1.Focus()
         TopMost = True

@@ -31,7 +31,7 @@ Public Class files
                         nodename = schemereader.Name()
                         Select Case nodename
                             Case "Name"
-                                tilename = schemereader.ReadInnerXml.ToString
+                                tilename = schemereader.ReadString.ToString
                                 ' The position is appended before it advances, so a first tile
                                 ' named Mail becomes Mail0.
                                 newPanel.Name = tilename & newPos
@@ -41,13 +41,13 @@ Public Class files
                                 ' Values must convert to integers from 0 to 255, or the conversion
                                 ' or FromArgb throws. Each later channel reuses the earlier ones,
                                 ' so the colour is complete only after TileB.
-                                r = schemereader.ReadInnerXml
+                                r = schemereader.ReadString
                                 newPanel.BackColor = Color.FromArgb(r, 0, 0)
                             Case "TileG"
-                                g = schemereader.ReadInnerXml
+                                g = schemereader.ReadString
                                 newPanel.BackColor = Color.FromArgb(r, g, 0)
                             Case "TileB"
-                                b = schemereader.ReadInnerXml
+                                b = schemereader.ReadString
                                 newPanel.BackColor = Color.FromArgb(r, g, b)
 
                         End Select

@@ -6,7 +6,7 @@ Public Class photos
     Private Sub photos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' A form 800 high gives a 600-high panel.
         FlowL.Height = Me.Height * 3 / 4
-        Dim dir = New IO.DirectoryInfo("C:\Users\" & Environment.UserName & "\Pictures")
+        Dim dir = New IO.DirectoryInfo(Environment.GetFolderPath(Environment.SpecialFolder.MyPictures))
 
         Dim imgInfo() As IO.FileInfo = dir.GetFiles("*.jpg")
         For Each info As IO.FileInfo In imgInfo

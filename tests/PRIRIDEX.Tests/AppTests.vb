@@ -8,11 +8,11 @@ Public Class AppTests
 
     Private Sub WriteApp(ByVal file As String, ByVal name As String, ByVal tileR As String, ByVal size As String,
                          Optional ByVal closeButton As String = "True", Optional ByVal dockButtons As String = "True")
-        ' One element a line, as the README shows them.
-        IO.File.WriteAllLines(Path.Combine(Folder, "Apps", file & ".ibbe"), {"<App>", $"<Name>{name}</Name>",
+        ' The elements follow one another with nothing between them.
+        IO.File.WriteAllText(Path.Combine(Folder, "Apps", file & ".ibbe"), String.Concat("<App>", $"<Name>{name}</Name>",
             $"<TileR>{tileR}</TileR>", "<TileG>100</TileG>", "<TileB>50</TileB>", $"<TileSize>{size}</TileSize>",
             "<TopR>20</TopR>", "<TopG>40</TopG>", "<TopB>60</TopB>",
-            $"<CloseButton>{closeButton}</CloseButton>", $"<DockButtons>{dockButtons}</DockButtons>", "</App>"})
+            $"<CloseButton>{closeButton}</CloseButton>", $"<DockButtons>{dockButtons}</DockButtons>", "</App>"))
     End Sub
 
     Private Function AppFiles() As String()
@@ -44,13 +44,13 @@ Public Class AppTests
     End Sub
 
     <Fact>
-    Public Sub AppFileWithABadColourStopsTheTiles()
+    Public Sub AppFileWithABadColourAddsNoTile()
         For Each name In {"Alpha", "Beta", "Gamma", "Delta"}
             WriteApp(name, name, "10", "Small")
         Next
         WriteApp("Bad", "Bad", "red", "Small")
         Forms.Form1.Show()
-        Assert.Equal(AppFiles().TakeWhile(Function(f) f <> "Bad"), Forms.Form1.newGroup.Items.Select(Function(i) i.Name))
+        Assert.Equal(AppFiles().Where(Function(f) f <> "Bad"), Forms.Form1.newGroup.Items.Select(Function(i) i.Name))
     End Sub
 
     <Fact>
@@ -75,7 +75,9 @@ Public Class AppTests
 
     <Fact>
     Public Sub PhotosShowsThePicturesJpgFirst()
-        Dim pictures As String = Directory.CreateDirectory(Path.Combine("C:", "Users", Environment.UserName, "Pictures")).FullName
+        ' A Pictures folder moved elsewhere, as the user's folder settings may put it.
+        Dim pictures As String = Directory.CreateDirectory(Path.Combine(Folder, "My Photos")).FullName
+        Environment.SetEnvironmentVariable("XDG_PICTURES_DIR", pictures)
         Using picture As New Bitmap(4, 4)
             picture.Save(Path.Combine(pictures, "a.png"), ImageFormat.Png)
             picture.Save(Path.Combine(pictures, "b.jpg"), ImageFormat.Jpeg)

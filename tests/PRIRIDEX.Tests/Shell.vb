@@ -53,6 +53,7 @@ Public MustInherit Class Shell
             openForm.Dispose()
         Next
         Environment.CurrentDirectory = Path.GetTempPath()
+        Environment.SetEnvironmentVariable("XDG_PICTURES_DIR", Nothing)
         Directory.Delete(Folder, True)
     End Sub
 End Class

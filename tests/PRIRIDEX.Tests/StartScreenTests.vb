@@ -99,5 +99,13 @@ Public Class StartScreenTests
         Raise(bar.charm_start, "OnClick", EventArgs.Empty)
         ' Mono reads a maximized window back as Normal, so its size shows that it is maximized.
         Assert.True(Eventually(Function() Forms.Form1.WindowState <> FormWindowState.Minimized AndAlso Forms.Form1.Bounds = screen))
+
+        ' The pointer leaves the bar, then comes back to a hot corner before the bar has faded out.
+        Cursor.Position = New Point(0, screen.Height \ 2)
+        Raise(bar.knowMouse, "OnTick", EventArgs.Empty)
+        Cursor.Position = New Point(screen.Width - 1, 0)
+        Raise(bar.knowMouse, "OnTick", EventArgs.Empty)
+        Assert.False(bar.hidetimer.Enabled)
+        Assert.True(Eventually(Function() bar.Opacity = 1 AndAlso Not bar.Timer1.Enabled))
     End Sub
 End Class
