@@ -85,15 +85,13 @@ Public Class Form1
                         Select Case reader.Name
                             Case "Name"
                                 Dim ibbeName As String
-                                Dim printString As String
                                 ' ReadString leaves the reader on the element's end tag, so the
                                 ' enclosing Read loop goes on to the next element.
-                                ibbeName = reader.ReadString.ToString
+                                ibbeName = reader.ReadString
                                 ' Spaces become underscores. TileControl1_SelectedItemChanged uses
                                 ' this tile Name as the folder for index.html, so "My App" looks
                                 ' in Apps\My_App.
-                                printString = ibbeName.Replace(" ", "_")
-                                newTile.Name = printString
+                                newTile.Name = ibbeName.Replace(" ", "_")
                                 ' Each Name element takes the next Id from tileID, which starts at
                                 ' 22.
                                 newTile.Id = tileID
@@ -180,7 +178,7 @@ Public Class Form1
 
                             Case "TileSize"
                                 Dim tileSize As String
-                                tileSize = reader.ReadString.ToString
+                                tileSize = reader.ReadString
                                 ' Only the exact text "Large" makes a large tile; any other value
                                 ' gives a small one.
                                 If tileSize = "Large" Then
@@ -208,7 +206,7 @@ Public Class Form1
     End Sub
 
     Private Sub TileControl1_SelectedItemChanged(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs) Handles TileControl1.SelectedItemChanged
-        Dim newApp As New WebInterface
+        Dim newApp As WebInterface
         ' For built-in tiles there is no matching Apps folder, so works becomes False and no
         ' window opens.
         indexHtml = Path.GetFullPath("Apps\" + TileControl1.SelectedItem.Name + "\index.html")
@@ -314,5 +312,5 @@ Public Class Form1
     Friend WithEvents newTile As DevExpress.XtraEditors.TileItem
     Dim newTileElement As DevExpress.XtraEditors.TileItemElement
     Dim tileID As Integer = 22
-    Dim newWebInterface As New WebInterface
+    Dim newWebInterface As WebInterface
 End Class

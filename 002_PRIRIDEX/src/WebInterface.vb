@@ -22,24 +22,24 @@ Public Class WebInterface
                             ' comes last. Each value must parse as an integer from 0 to 255, or
                             ' CInt or FromArgb throws.
                             Case "TopR"
-                                R = CInt(reader.ReadString.ToString)
+                                R = CInt(reader.ReadString)
                                 Me.Panel1.BackColor = Color.FromArgb(R, 0, 0)
                             Case "TopG"
-                                G = CInt(reader.ReadString.ToString)
+                                G = CInt(reader.ReadString)
                                 Me.Panel1.BackColor = Color.FromArgb(R, G, 0)
                             Case "TopB"
-                                B = CInt(reader.ReadString.ToString)
+                                B = CInt(reader.ReadString)
                                 Me.Panel1.BackColor = Color.FromArgb(R, G, B)
                             Case "CloseButton"
                                 ' Only the exact text "False" hides the button. Any other value,
                                 ' including "false", shows it.
-                                If reader.ReadString.ToString = "False" Then
+                                If reader.ReadString = "False" Then
                                     btn_close.Visible = False
                                 Else
                                     btn_close.Visible = True
                                 End If
                             Case "DockButtons"
-                                If reader.ReadString.ToString = "False" Then
+                                If reader.ReadString = "False" Then
                                     btn_dock.Visible = False
                                 Else
                                     btn_dock.Visible = True

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System
 Imports System.Xml
 Public Class files
     Dim newPanel As New Panel
@@ -15,12 +14,10 @@ Public Class files
             Dim schemereader As XmlReader = XmlReader.Create(New StringReader(contents))
             newLabel = New Label
             newPanel = New Panel
-            Dim name = file.Name.Replace(".ibbe", "")
             ' Tiles stack 128 pixels apart and are 120 high, leaving an 8-pixel gap. The position
             ' only advances on a Name element, so a file without one shares its spot with the next
             ' tile.
             newPanel.Location = New Point(0, newPos)
-            Dim nodename As String
             Dim r As Integer
             Dim g As Integer
             Dim b As Integer
@@ -28,10 +25,9 @@ Public Class files
             While schemereader.Read
                 Select Case schemereader.NodeType
                     Case XmlNodeType.Element
-                        nodename = schemereader.Name()
-                        Select Case nodename
+                        Select Case schemereader.Name
                             Case "Name"
-                                tilename = schemereader.ReadString.ToString
+                                tilename = schemereader.ReadString
                                 ' The position is appended before it advances, so a first tile
                                 ' named Mail becomes Mail0.
                                 newPanel.Name = tilename & newPos
