@@ -3,7 +3,7 @@ Imports System.Xml
 Public Class files
     Dim newPanel As New Panel
     Dim newLabel As New Label
-    Dim newPos As String = 0
+    Dim newPos As Integer = 0
     Private Sub files_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' This folder is resolved against the current directory, and so is the relative path read
         ' below.

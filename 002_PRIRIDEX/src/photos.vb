@@ -1,7 +1,7 @@
 Public Class photos
 
     Private newPicB As New PictureBox
-    Private newPos As String = 0
+    Private newPos As Integer = 0
 
     Private Sub photos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' A form 800 high gives a 600-high panel.
