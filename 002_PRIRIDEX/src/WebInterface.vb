@@ -1,6 +1,6 @@
 Public Class WebInterface
 
-    Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles btn_close.Click
+    Private Sub btn_close_Click(sender As Object, e As EventArgs) Handles btn_close.Click
         Me.Close()
     End Sub
 

@@ -8,8 +8,8 @@ Public Class files
         ' This folder is resolved against the current directory, and so is the relative path read
         ' below.
         Dim dirInfo As New IO.DirectoryInfo(Path.GetFullPath("Apps"))
-        Dim NameFile As FileInfo() = dirInfo.GetFiles("*.ibbe")
-        For Each file As FileInfo In NameFile
+        Dim appFiles As FileInfo() = dirInfo.GetFiles("*.ibbe")
+        For Each file As FileInfo In appFiles
             Dim contents As String = My.Computer.FileSystem.ReadAllText("Apps\" & file.Name)
             Dim schemereader As XmlReader = XmlReader.Create(New StringReader(contents))
             newLabel = New Label
