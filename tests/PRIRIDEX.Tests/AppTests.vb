@@ -7,12 +7,12 @@ Public Class AppTests
     Inherits Shell
 
     Private Sub WriteApp(ByVal file As String, ByVal name As String, ByVal tileR As String, ByVal size As String,
-                         Optional ByVal closeButton As String = "True", Optional ByVal dockButtons As String = "True")
+                         Optional ByVal closeButton As String = "True")
         ' The elements follow one another with nothing between them.
         IO.File.WriteAllText(Path.Combine(Folder, "Apps", file & ".ibbe"), String.Concat("<App>", $"<Name>{name}</Name>",
             $"<TileR>{tileR}</TileR>", "<TileG>100</TileG>", "<TileB>50</TileB>", $"<TileSize>{size}</TileSize>",
             "<TopR>20</TopR>", "<TopG>40</TopG>", "<TopB>60</TopB>",
-            $"<CloseButton>{closeButton}</CloseButton>", $"<DockButtons>{dockButtons}</DockButtons>", "</App>"))
+            $"<CloseButton>{closeButton}</CloseButton>", "<DockButtons>True</DockButtons>", "</App>"))
     End Sub
 
     Private Function AppFiles() As String()
